@@ -15,8 +15,7 @@ Public Class Form1
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        ' MousePosition is in screen coordinates and is used here unchanged as a client location.
-        PictureBox1.Location = MousePosition
+        PictureBox1.Location = PointToClient(MousePosition)
         ' The hidden panel is the hit box tested for collisions, 40 px right of and below the
         ' hand's top-left corner, so it must move with any change to the hand picture.
         Panel1.Location = New Point(PictureBox1.Location.X + 40, PictureBox1.Location.Y + 40)
