@@ -5,6 +5,14 @@ Public Class Form1Tests
 
     Private ReadOnly form As New Form1 With {.StartPosition = FormStartPosition.Manual, .Location = New Point(120, 80)}
 
+    ' Starting GDI+ opens and at once closes an X connection; the one Windows Forms opens right after it
+    ' was now and then reset in the test host (about one run in twenty), so GDI+ starts first, apart.
+    Shared Sub New()
+        Using New Bitmap(1, 1)
+        End Using
+        Threading.Thread.Sleep(300)
+    End Sub
+
     Public Sub New()
         form.Show()
     End Sub
