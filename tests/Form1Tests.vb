@@ -128,7 +128,8 @@ Public Class Form1Tests
     Public Sub GameOver_WhenAHandTouchesTheHitBoxOrTheRedHandLeavesRight()
         Dim starts = {form.PictureBox2.Location, form.PictureBox3.Location, form.PictureBox4.Location}
         form.Button1.PerformClick()
-        For Each ending As Action In {Sub() form.PictureBox3.Location = form.Panel1.Location, Sub() form.PictureBox1.Left = 481}
+        ' The last ending leaves the hit box over a hand's start place: the next round must not end on its first check.
+        For Each ending As Action In {Sub() form.PictureBox3.Location = form.Panel1.Location, Sub() form.PictureBox1.Left = 481, Sub() form.Panel1.Location = form.PictureBox4.Location}
             Tick(form.Timer11)
             Tick(form.Timer11)
             Tick(form.Timer5)
@@ -140,6 +141,8 @@ Public Class Form1Tests
             Assert.True(form.Label1.Visible)
             Assert.True(form.Button1.Visible)
             form.Button1.PerformClick()
+            Tick(form.Timer2)
+            Assert.True(form.Timer1.Enabled)
             Tick(form.Timer11)
             Assert.Equal("0", form.Label3.Text)
         Next
