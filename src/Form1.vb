@@ -43,7 +43,7 @@ Public Class Form1
         If PictureBox1.Location.X > 480 Then
             Timer1.Enabled = False
             PictureBox1.Visible = False
-            PictureBox1.Location = New Point(Button1.Location.X, Button1.Location.Y)
+            PictureBox1.Location = Button1.Location
             Panel1.Location = New Point(PictureBox1.Location.X + 40, PictureBox1.Location.Y + 40)
             Button1.Visible = True
             Timer2.Enabled = False
